@@ -1,0 +1,5 @@
+Public Module GlobalVariables
+
+    Public ResultsOK As Boolean
+
+End Module

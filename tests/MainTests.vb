@@ -1,0 +1,64 @@
+Imports Globals
+Imports Xunit
+
+''' <summary>
+''' The jobs of 001_aMain: the start, project information, licence and terrain information.
+''' </summary>
+Public Class MainTests
+
+    Public Shared Sub UseTempDataFolder()
+        GlobalMain.Main.ProgramDatafolder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName()) & Path.DirectorySeparatorChar
+    End Sub
+
+    <Fact>
+    Sub Start_CreatesDataFolder_SavedCodeRefusedMeansDemo()
+        UseTempDataFolder()
+        Directory.CreateDirectory(GlobalMain.Main.ProgramDatafolder)
+        File.WriteAllText(GlobalMain.Main.ProgramDatafolder & GlobalMain.Main.LicenseFile, "ANY-CODE")
+        GlobalMain.Main.Demo = False
+        Using frm As New aMain.frmMain
+            frm.Show()
+            Assert.Equal("Weld: Untitled", frm.Text)
+            Assert.False(GlobalMain.LicCheck)
+            Assert.True(GlobalMain.Main.Demo)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub General_TypedNameAndIdentificationReachProject()
+        Using frm As New aMain.frmGeneral
+            frm.Show()
+            Find(Of TextBox)(frm, "txtProj").Text = "Bridge"
+            Find(Of TextBox)(frm, "txtIdent").Text = "B-12"
+            frm.ValidateChildren()
+            Assert.Equal("Bridge", GlobalMain.p_Nortaza.Proj)
+            Assert.Equal("B-12", GlobalMain.p_Nortaza.Ident)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub License_CodeIsRefused_DialogStays_CancelLeavesNoLicence()
+        Using frm As New aMain.frmLicense
+            frm.Show()
+            Find(Of TextBox)(frm, "txtLic").Text = "1234-5678"
+            Dim shown = Messages(Sub() Find(Of Button)(frm, "btnOK").PerformClick())
+            Assert.Equal({" Wrong license code try again "}, shown)
+            Assert.False(GlobalMain.LicCheck)
+            Assert.True(frm.Visible)
+            Find(Of Button)(frm, "btnCancel").PerformClick()
+            Assert.False(GlobalMain.LicCheck)
+            Assert.False(frm.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Terrain_OpensAtItsSize_ClickCloses()
+        Using frm As New aMain.frmInfoTerrain
+            frm.Show()
+            Assert.Equal(New Size(599, 685), frm.Size)
+            Raise(Find(Of PictureBox)(frm, "PictureBox1"), "OnClick")
+            Assert.False(frm.Visible)
+        End Using
+    End Sub
+
+End Class
