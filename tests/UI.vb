@@ -5,7 +5,7 @@ Imports Xunit
 
 ''' <summary>
 ''' What the tests do as a user would: find a control by name, raise an event the way a click or a
-''' choice raises it, and close the message boxes that come up, keeping their text.
+''' choice raises it, and answer the modal windows that come up.
 ''' </summary>
 Module UI
 
@@ -19,21 +19,31 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' Runs act; each message box it brings up is closed by a timer, and their texts are returned.
+    ''' Runs act; each message box it brings up is closed, and their texts are returned.
     ''' </summary>
     Function Messages(act As Action) As List(Of String)
         Dim seen As New List(Of String)
+        Answer("MessageBoxForm", act, Sub(box)
+                                          seen.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                          box.Close()
+                                      End Sub)
+        Return seen
+    End Function
+
+    ''' <summary>
+    ''' Runs act; a timer hands each modal window of the named type that it opens to handle, which
+    ''' must close it.
+    ''' </summary>
+    Sub Answer(typeName As String, act As Action, handle As Action(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each box In Application.OpenForms.Cast(Of Form).Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                       seen.Add(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
-                                       box.Close()
+                                   For Each f In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType().Name = typeName).ToList()
+                                       handle(f)
                                    Next
                                End Sub
         timer.Start()
         act()
         timer.Dispose()
-        Return seen
-    End Function
+    End Sub
 
 End Module
