@@ -37,9 +37,11 @@ Module UI
     Sub Answer(typeName As String, act As Action, handle As Action(Of Form))
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
+                                   timer.Stop()
                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(o) o.GetType().Name = typeName).ToList()
                                        handle(f)
                                    Next
+                                   timer.Start()
                                End Sub
         timer.Start()
         act()

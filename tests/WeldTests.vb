@@ -229,8 +229,8 @@ Public Class WeldTests
     End Sub
 
     ''' <summary>
-    ''' The Section button opens the dialog: OK stores the edited and added rows and makes the
-    ''' current row Prof; Cancel changes nothing.
+    ''' The Section button opens the dialog: a row without a grade keeps it open; OK stores the
+    ''' edited and added rows and makes the current row Prof; Cancel changes nothing.
     ''' </summary>
     <Fact>
     Sub SectionDialog_OkStoresRows_CancelChangesNothing()
@@ -242,9 +242,13 @@ Public Class WeldTests
                 Answer("frmProfile", Sub() section.PerformClick(), Sub(dialog)
                                                                        Dim grid = Find(Of DataGridView)(dialog, "dgvProfile")
                                                                        grid.Rows(0).Cells(1).Value = "IPE 220"
-                                                                       grid.Rows.Add(101, "IPE 240", "S275", "240", "120", "6,2", "9.8", True)
+                                                                       grid.Rows.Add(101, "IPE 240", Nothing, "240", "120", "6,2", "9.8", True)
                                                                        grid.CurrentCell = grid.Rows(4).Cells(0)
-                                                                       Find(Of Button)(dialog, "btnOK").PerformClick()
+                                                                       Dim ok = Find(Of Button)(dialog, "btnOK")
+                                                                       Assert.Equal({" Each section needs an Id, a grade and its sizes as numbers "}, Messages(Sub() ok.PerformClick()))
+                                                                       Assert.Equal(4, GlobalProfile.ProfListSteel.Count)
+                                                                       grid.Rows(4).Cells(2).Value = "S275"
+                                                                       ok.PerformClick()
                                                                    End Sub)
                 Assert.Equal(5, GlobalProfile.ProfListSteel.Count)
                 Assert.Equal("IPE 220 - S355", GlobalProfile.ProfListSteel(0).NameMat)

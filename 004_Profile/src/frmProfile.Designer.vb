@@ -35,6 +35,7 @@ Partial Class frmProfile
         '
         'dgvProfile
         '
+        Me.dgvProfile.AllowUserToDeleteRows = False
         Me.dgvProfile.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.colId, Me.colName, Me.colGrade, Me.colH, Me.colB, Me.colTw, Me.colTf1, Me.colCopehole})
         Me.dgvProfile.Location = New System.Drawing.Point(12, 12)
         Me.dgvProfile.Name = "dgvProfile"

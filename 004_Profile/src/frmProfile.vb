@@ -16,16 +16,8 @@ Public Class frmProfile
     End Sub
 
     ''' <summary>
-    ''' A new row starts as a copy of the first section, so every cell holds a value.
-    ''' </summary>
-    Private Sub dgvProfile_DefaultValuesNeeded(sender As Object, e As DataGridViewRowEventArgs) Handles dgvProfile.DefaultValuesNeeded
-        For Each c As DataGridViewCell In e.Row.Cells
-            c.Value = dgvProfile.Rows(0).Cells(c.ColumnIndex).Value
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' A cell that is no number keeps the dialog open with a message, and the list as it was.
+    ''' A row with a size or Id that is no number, or with no grade, keeps the dialog open with a
+    ''' message, and the list as it was.
     ''' </summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         Dim sections As New List(Of GlobalProfile.sProfile)
@@ -33,13 +25,13 @@ Public Class frmProfile
             For Each r As DataGridViewRow In dgvProfile.Rows
                 If r.IsNewRow Then Continue For
                 Dim p As New GlobalProfile.sProfile With {.Id = convertDecimal(r.Cells(0).Value), .Name = r.Cells(1).Value,
-                    .Grade = r.Cells(2).Value, .h = convertDecimal(r.Cells(3).Value), .b = convertDecimal(r.Cells(4).Value),
+                    .Grade = GlobalMaterial.MatSteelData(r.Cells(2).Value).Name, .h = convertDecimal(r.Cells(3).Value), .b = convertDecimal(r.Cells(4).Value),
                     .tw = convertDecimal(r.Cells(5).Value), .tf1 = convertDecimal(r.Cells(6).Value), .respCopehole = r.Cells(7).Value}
                 p.NameMat = p.Name & " - " & p.Grade
                 sections.Add(p)
             Next
         Catch ex As Exception
-            MsgBox(" You Must Enter a numeric number ")
+            MsgBox(" Each section needs an Id, a grade and its sizes as numbers ")
             Me.DialogResult = DialogResult.None
             Exit Sub
         End Try
