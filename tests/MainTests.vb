@@ -61,4 +61,29 @@ Public Class MainTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Each Weld menu entry puts its panel beside the results; an edit in the panel changes the
+    ''' painted results, and after Weld setting the panel is made anew.
+    ''' </summary>
+    <Theory>
+    <InlineData("mnuWeldDetail", "txt11", "Weld A: fuk = ")>
+    <InlineData("mnuWeldFatigue", "txt12", "2a (root gap) = ")>
+    <InlineData("mnuWeldJoint", "txt1", "Section: ")>
+    Sub MainWindow_WeldMenuShowsPanel_EditChangesResults(entry As String, box As String, heading As String)
+        UseTempDataFolder()
+        Using frm As New aMain.frmMain
+            frm.Show()
+            Dim weld = CType(frm.MainMenuStrip.Items("mnuWeld"), ToolStripMenuItem)
+            weld.DropDownItems(entry).PerformClick()
+            Dim panel = Find(Of Panel)(frm, "pnlWeld").Controls.OfType(Of Form).Single()
+            Dim before = frm.Results()
+            Assert.StartsWith(heading, before)
+            Find(Of TextBox)(panel, box).Text = "333"
+            Raise(Find(Of TextBox)(panel, box), "OnValidated")
+            Assert.NotEqual(before, frm.Results())
+            Answer("frmSetupWeld", Sub() weld.DropDownItems("mnuWeldSetting").PerformClick(), Sub(dialog) dialog.Close())
+            Assert.NotSame(panel, Find(Of Panel)(frm, "pnlWeld").Controls.OfType(Of Form).Single())
+        End Using
+    End Sub
+
 End Class

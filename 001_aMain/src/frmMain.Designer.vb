@@ -25,9 +25,13 @@ Partial Class frmMain
         Me.mnuLicense = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuWeld = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuWeldDetail = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuWeldFatigue = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuWeldJoint = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuWeldSetting = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuInfo = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTerrain = New System.Windows.Forms.ToolStripMenuItem()
+        Me.pnlWeld = New System.Windows.Forms.Panel()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -50,9 +54,15 @@ Partial Class frmMain
         '
         'mnuWeld
         '
-        Me.mnuWeld.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuWeldSetting})
+        Me.mnuWeld.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuWeldDetail, Me.mnuWeldFatigue, Me.mnuWeldJoint, Me.mnuWeldSetting})
         Me.mnuWeld.Name = "mnuWeld"
         Me.mnuWeld.Text = "Weld"
+        Me.mnuWeldDetail.Name = "mnuWeldDetail"
+        Me.mnuWeldDetail.Text = "Weld detail"
+        Me.mnuWeldFatigue.Name = "mnuWeldFatigue"
+        Me.mnuWeldFatigue.Text = "Weld fatigue"
+        Me.mnuWeldJoint.Name = "mnuWeldJoint"
+        Me.mnuWeldJoint.Text = "Weld joint"
         Me.mnuWeldSetting.Name = "mnuWeldSetting"
         Me.mnuWeldSetting.Text = "Weld setting..."
         '
@@ -64,10 +74,19 @@ Partial Class frmMain
         Me.mnuTerrain.Name = "mnuTerrain"
         Me.mnuTerrain.Text = "Terrain"
         '
+        'pnlWeld
+        '
+        Me.pnlWeld.AutoSize = True
+        Me.pnlWeld.AutoSizeMode = System.Windows.Forms.AutoSizeMode.GrowAndShrink
+        Me.pnlWeld.Location = New System.Drawing.Point(0, 26)
+        Me.pnlWeld.Name = "pnlWeld"
+        Me.pnlWeld.Size = New System.Drawing.Size(430, 519)
+        '
         'frmMain
         '
         Me.BackColor = System.Drawing.SystemColors.Window
-        Me.ClientSize = New System.Drawing.Size(820, 545)
+        Me.ClientSize = New System.Drawing.Size(900, 620)
+        Me.Controls.Add(Me.pnlWeld)
         Me.Controls.Add(Me.MenuStrip1)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "frmMain"
@@ -84,7 +103,11 @@ Partial Class frmMain
     Friend WithEvents mnuLicense As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuWeld As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWeldDetail As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWeldFatigue As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuWeldJoint As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuWeldSetting As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuInfo As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTerrain As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlWeld As System.Windows.Forms.Panel
 End Class
