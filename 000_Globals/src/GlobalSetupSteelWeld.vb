@@ -35,7 +35,7 @@ Public Module GlobalSetupSteelWeld
         For n = 0 To factors.GetUpperBound(0)
             SetupSteelData.Add(factors(n, 0), New sSetupSteelData With {.CountryName = factors(n, 0), .gm0 = factors(n, 1), .gm2 = factors(n, 2)})
         Next
-        SetupWeld = New sSetupWeld With {.CountryName = "Europe", .gm0 = 1.0, .gm2 = 1.25, .betaweld = 0.9,
+        SetupWeld = New sSetupWeld With {.CountryName = "Europe", .gm0 = SetupSteelData("Europe").gm0, .gm2 = SetupSteelData("Europe").gm2, .betaweld = 0.9,
             .weldA_Grooveangle = 45, .weldB_Grooveangle = 45,
             .weldA_sFactor = 0.3, .weldA_zFactor = 0.2, .weldA_aFactor = 0.4,
             .weldB_sFactor = 0.3, .weldB_zFactor = 0.2, .weldB_aFactor = 0.4}
