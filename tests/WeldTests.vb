@@ -229,8 +229,9 @@ Public Class WeldTests
     End Sub
 
     ''' <summary>
-    ''' The Section button opens the dialog: a row without a grade keeps it open; OK stores the
-    ''' edited and added rows and makes the current row Prof; Cancel changes nothing.
+    ''' The Section button opens the dialog: a row without a grade keeps it open, with the row as
+    ''' typed, once the message loop has run (a later tick); OK stores the edited and added rows
+    ''' and makes the current row Prof; Cancel changes nothing.
     ''' </summary>
     <Fact>
     Sub SectionDialog_OkStoresRows_CancelChangesNothing()
@@ -239,17 +240,27 @@ Public Class WeldTests
             Using frm As New aWeld.frmWeldJoint
                 frm.Show()
                 Dim section = Find(Of Button)(frm, "btnSection")
+                Dim ticks = 0, listed = 0, shown As List(Of String) = Nothing, typed As Object = Nothing
                 Answer("frmProfile", Sub() section.PerformClick(), Sub(dialog)
                                                                        Dim grid = Find(Of DataGridView)(dialog, "dgvProfile")
-                                                                       grid.Rows(0).Cells(1).Value = "IPE 220"
-                                                                       grid.Rows.Add(101, "IPE 240", Nothing, "240", "120", "6,2", "9.8", True)
-                                                                       grid.CurrentCell = grid.Rows(4).Cells(0)
                                                                        Dim ok = Find(Of Button)(dialog, "btnOK")
-                                                                       Assert.Equal({" Each section needs an Id, a grade and its sizes as numbers "}, Messages(Sub() ok.PerformClick()))
-                                                                       Assert.Equal(4, GlobalProfile.ProfListSteel.Count)
-                                                                       grid.Rows(4).Cells(2).Value = "S275"
-                                                                       ok.PerformClick()
+                                                                       ticks += 1
+                                                                       If ticks = 1 Then
+                                                                           grid.Rows(0).Cells(1).Value = "IPE 220"
+                                                                           grid.Rows.Add(101, "IPE 240", Nothing, "240", "120", "6,2", "9.8", True)
+                                                                           grid.CurrentCell = grid.Rows(4).Cells(0)
+                                                                           shown = Messages(Sub() ok.PerformClick())
+                                                                           listed = GlobalProfile.ProfListSteel.Count
+                                                                       Else
+                                                                           typed = grid.Rows(4).Cells(1).Value
+                                                                           grid.Rows(4).Cells(2).Value = "S275"
+                                                                           ok.PerformClick()
+                                                                       End If
                                                                    End Sub)
+                Assert.Equal({" Each section needs an Id, a grade and its sizes as numbers "}, shown)
+                Assert.Equal(4, listed)
+                Assert.Equal(2, ticks)
+                Assert.Equal("IPE 240", typed)
                 Assert.Equal(5, GlobalProfile.ProfListSteel.Count)
                 Assert.Equal("IPE 220 - S355", GlobalProfile.ProfListSteel(0).NameMat)
                 Assert.Equal(6.2F, GlobalProfile.Prof.tw)

@@ -17,7 +17,8 @@ Public Class frmProfile
 
     ''' <summary>
     ''' A row with a size or Id that is no number, or with no grade, keeps the dialog open with a
-    ''' message, and the list as it was.
+    ''' message, and the list as it was. Only a good list makes OK the dialog's result: Mono
+    ''' closes a modal dialog once its result is set, even when it is set back to None.
     ''' </summary>
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         Dim sections As New List(Of GlobalProfile.sProfile)
@@ -32,12 +33,12 @@ Public Class frmProfile
             Next
         Catch ex As Exception
             MsgBox(" Each section needs an Id, a grade and its sizes as numbers ")
-            Me.DialogResult = DialogResult.None
             Exit Sub
         End Try
         GlobalProfile.ProfListSteel.Clear()
         GlobalProfile.ProfListSteel.AddRange(sections)
         GlobalProfile.Prof = sections(Math.Min(dgvProfile.CurrentRow.Index, sections.Count - 1))
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class
