@@ -86,4 +86,19 @@ Public Class MainTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' Closing the window validates its children under Mono; the joint panel's hidden, empty
+    ''' cope hole box must not bring a message then.
+    ''' </summary>
+    <Fact>
+    Sub MainWindow_CloseWithJointPanel_BringsNoMessage()
+        UseTempDataFolder()
+        Using frm As New aMain.frmMain
+            frm.Show()
+            CType(frm.MainMenuStrip.Items("mnuWeld"), ToolStripMenuItem).DropDownItems("mnuWeldJoint").PerformClick()
+            Assert.Empty(Messages(Sub() frm.Close()))
+            Assert.False(frm.Visible)
+        End Using
+    End Sub
+
 End Class

@@ -80,6 +80,14 @@ Public Class frmMain
         Invalidate()
     End Sub
 
+    ''' <summary>
+    ''' Mono's Form.WmClose validates every child when the window closes, hidden ones too, and a
+    ''' panel's hidden, empty box then brings its message; what is hidden is not validated here.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return ValidateChildren(ValidationConstraints.Selectable Or ValidationConstraints.Visible)
+    End Function
+
     Private Sub frmMain_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         e.Graphics.DrawString(Results(), GlobalWritePrint.formFont, Brushes.Black, pnlWeld.Right + 10, pnlWeld.Top + 10)
     End Sub
