@@ -116,6 +116,25 @@ Public Class WeldTests
     End Sub
 
     ''' <summary>
+    ''' The Inactive box stays visible while weld B's group is hidden, so weld B can be turned on
+    ''' again, and its results come back in the main window.
+    ''' </summary>
+    <Fact>
+    Sub WeldDetail_InactiveBox_TurnsWeldBOffAndOn()
+        MainTests.UseTempDataFolder()
+        Using frm As New aMain.frmMain
+            frm.Show()
+            CType(frm.MainMenuStrip.Items("mnuWeld"), ToolStripMenuItem).DropDownItems("mnuWeldDetail").PerformClick()
+            Dim inactive = Find(Of CheckBox)(frm, "chk2")
+            inactive.Checked = True
+            Assert.True(inactive.Visible)
+            Assert.Contains("Weld B: inactive", frm.Results())
+            inactive.Checked = False
+            Assert.Contains("Weld B: fuk = ", frm.Results())
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' t = 12, sigma w = 150, tau = 75 in S355: directional 248.75/(510/(0.9·1.25)) = 0.549;
     ''' simplified sqrt(150² + 75²)/(510/(sqrt 3·0.9·1.25)) = 0.641; betaw typed as 1.0 gives
     ''' 248.75/408 = 0.610.

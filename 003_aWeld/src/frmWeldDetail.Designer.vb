@@ -383,7 +383,6 @@ Partial Class frmWeldDetail
         'grb2
         '
         Me.grb2.Controls.Add(Me.chkWeldBSimpl)
-        Me.grb2.Controls.Add(Me.chk2)
         Me.grb2.Controls.Add(Me.grp21)
         Me.grb2.Controls.Add(Me.txt20)
         Me.grb2.Controls.Add(Me.Label9)
@@ -411,7 +410,7 @@ Partial Class frmWeldDetail
         'chk2
         '
         Me.chk2.AutoSize = True
-        Me.chk2.Location = New System.Drawing.Point(95, 473)
+        Me.chk2.Location = New System.Drawing.Point(312, 479)
         Me.chk2.Name = "chk2"
         Me.chk2.Size = New System.Drawing.Size(73, 19)
         Me.chk2.TabIndex = 26
@@ -696,6 +695,7 @@ Partial Class frmWeldDetail
         Me.BackColor = System.Drawing.SystemColors.ButtonHighlight
         Me.ClientSize = New System.Drawing.Size(425, 515)
         Me.ControlBox = False
+        Me.Controls.Add(Me.chk2)
         Me.Controls.Add(Me.grb1)
         Me.Controls.Add(Me.grb2)
         Me.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

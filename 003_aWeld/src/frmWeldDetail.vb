@@ -260,8 +260,8 @@ Public Class frmWeldDetail
             chkWeldBSimpl.Checked = False
         End If
 
-        ' An inactive weld B hides the whole right group; chk2 is itself a child of grb2 and is
-        ' hidden with it.
+        ' An inactive weld B hides the whole right group; chk2 lies on the panel over it and stays
+        ' visible, so weld B can be turned on again.
         If GlobalWeld.weldD2.respInactive Then
             chk2.Checked = True
             grb2.Visible = False
