@@ -87,6 +87,29 @@ Public Class MainTests
     End Sub
 
     ''' <summary>
+    ''' A dialog opened from the menu is disposed once it closes: under Mono the finalizer of an
+    ''' undisposed owned dialog lays out the main window on the finalizer thread and ends the
+    ''' program.
+    ''' </summary>
+    <Theory>
+    <InlineData("mnuProject", "mnuGeneral", "frmGeneral")>
+    <InlineData("mnuProject", "mnuLicense", "frmLicense")>
+    <InlineData("mnuWeld", "mnuWeldSetting", "frmSetupWeld")>
+    Sub MainWindow_MenuDialog_IsDisposedOnceClosed(menu As String, entry As String, dialogType As String)
+        UseTempDataFolder()
+        Using frm As New aMain.frmMain
+            frm.Show()
+            Dim dialog As Form = Nothing
+            Dim item = CType(frm.MainMenuStrip.Items(menu), ToolStripMenuItem).DropDownItems(entry)
+            Answer(dialogType, Sub() item.PerformClick(), Sub(d)
+                                                             dialog = d
+                                                             d.Close()
+                                                         End Sub)
+            Assert.True(dialog.IsDisposed)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Closing the window validates its children under Mono; the joint panel's hidden, empty
     ''' cope hole box must not bring a message then.
     ''' </summary>

@@ -25,16 +25,20 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuGeneral_Click(sender As Object, e As EventArgs) Handles mnuGeneral.Click
-        Dim frm As New frmGeneral
-        frm.ShowDialog(Me)
+        Using frm As New frmGeneral
+            frm.ShowDialog(Me)
+        End Using
     End Sub
 
     ''' <summary>
-    ''' A code accepted by the dialog ends demo mode.
+    ''' A code accepted by the dialog ends demo mode. The menu's dialogs are disposed once closed:
+    ''' under Mono the finalizer of an undisposed owned dialog lays out this window on the
+    ''' finalizer thread and ends the program.
     ''' </summary>
     Private Sub mnuLicense_Click(sender As Object, e As EventArgs) Handles mnuLicense.Click
-        Dim frm As New frmLicense
-        frm.ShowDialog(Me)
+        Using frm As New frmLicense
+            frm.ShowDialog(Me)
+        End Using
         If GlobalMain.LicCheck Then GlobalMain.Main.Demo = False
     End Sub
 
@@ -58,8 +62,9 @@ Public Class frmMain
     ''' The active panel is made anew afterwards, so its captions and results follow the setting.
     ''' </summary>
     Private Sub mnuWeldSetting_Click(sender As Object, e As EventArgs) Handles mnuWeldSetting.Click
-        Dim frm As New Setting.frmSetupWeld
-        frm.ShowDialog(Me)
+        Using frm As New Setting.frmSetupWeld
+            frm.ShowDialog(Me)
+        End Using
         If active IsNot Nothing Then ShowPanel(Activator.CreateInstance(active.GetType()))
     End Sub
 
