@@ -124,4 +124,41 @@ Public Class MainTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' After OK in the section dialog the joint panel is made anew once the message loop is idle
+    ''' (a later tick): it lists the new section, and the painted results follow the section it
+    ''' shows.
+    ''' </summary>
+    <Fact>
+    Sub MainWindow_SectionDialogOk_JointPanelListsNewSection()
+        UseTempDataFolder()
+        Dim sections = GlobalProfile.ProfListSteel.ToList()
+        Try
+            Using frm As New aMain.frmMain
+                Dim ticks = 0, listed As String() = Nothing, shown = "", results = ""
+                Answer("frmMain", Sub() frm.ShowDialog(), Sub(main)
+                                                              ticks += 1
+                                                              If ticks = 1 Then
+                                                                  CType(frm.MainMenuStrip.Items("mnuWeld"), ToolStripMenuItem).DropDownItems("mnuWeldJoint").PerformClick()
+                                                                  Answer("frmProfile", Sub() Find(Of Button)(frm, "btnSection").PerformClick(), Sub(dialog)
+                                                                                                                                                      Find(Of DataGridView)(dialog, "dgvProfile").Rows.Add(104, "Test 1", "S275", "250", "120", "6", "9", False)
+                                                                                                                                                      Find(Of Button)(dialog, "btnOK").PerformClick()
+                                                                                                                                                  End Sub)
+                                                              Else
+                                                                  Dim profiles = Find(Of ComboBox)(frm, "cboProfile")
+                                                                  listed = profiles.Items.Cast(Of String).ToArray()
+                                                                  shown = profiles.Text
+                                                                  results = frm.Results()
+                                                                  main.Close()
+                                                              End If
+                                                          End Sub)
+                Assert.Contains("Test 1 - S275", listed)
+                Assert.StartsWith("Section: " & shown & vbCrLf, results)
+            End Using
+        Finally
+            GlobalProfile.ProfListSteel.Clear()
+            GlobalProfile.ProfListSteel.AddRange(sections)
+        End Try
+    End Sub
+
 End Class

@@ -22,6 +22,20 @@ Public Class frmMain
         Dim licenseFile = GlobalMain.Main.ProgramDatafolder & GlobalMain.Main.LicenseFile
         If File.Exists(licenseFile) Then GlobalMain.LicCheck = Helpers.License.checkLicense(File.ReadAllText(licenseFile))
         GlobalMain.Main.Demo = Not GlobalMain.LicCheck
+        AddHandler Application.Idle, AddressOf RenewPanel
+    End Sub
+
+    Private Sub frmMain_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        RemoveHandler Application.Idle, AddressOf RenewPanel
+    End Sub
+
+    ''' <summary>
+    ''' A panel clears ResultsOK when a dialog of its own has changed what it lists (the section
+    ''' dialog's OK); once that dialog has closed and the messages are handled, the panel is made
+    ''' anew.
+    ''' </summary>
+    Private Sub RenewPanel(sender As Object, e As EventArgs)
+        If Not ResultsOK AndAlso active IsNot Nothing Then ShowPanel(Activator.CreateInstance(active.GetType()))
     End Sub
 
     Private Sub mnuGeneral_Click(sender As Object, e As EventArgs) Handles mnuGeneral.Click
@@ -79,6 +93,7 @@ Public Class frmMain
     Private Sub ShowPanel(frm As Form)
         If active IsNot Nothing Then active.Dispose()
         active = frm
+        ResultsOK = True
         frm.TopLevel = False
         pnlWeld.Controls.Add(frm)
         frm.Show()
