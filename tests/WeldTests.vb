@@ -74,18 +74,32 @@ Public Class WeldTests
     ''' A1 = 2·5·(100 + 94.4) = 1944, hw = 183, A2 = 2·4·183 = 1464,
     ''' Iy = 1944·95.75² + 1464·183²/12 = 21.91e6; with N = 200 and My = 20 the flange weld has
     ''' sigma w = 200e3/3408 + 20e6·100/21.91e6 = 58.69 + 91.29 = 149.97, sigma perp = 106.05.
+    ''' A picked section with Id 220 shows the end-weld box, as it does at the start.
     ''' </summary>
     <Fact>
     Sub WeldJoint_Load_GivesResults()
-        Using frm As New aWeld.frmWeldJoint
-            frm.Show()
-            Type(frm, "txt1", "200")
-            Assert.Equal(200.0F, GlobalWeld.weldJoint.N)
-            Assert.Equal(510.0F, GlobalProfile.ProfWeld.fuk)
-            Assert.Equal(106.05, GlobalWeld.weldJ1.SigPerp, 2)
-            Assert.Equal(0.468, GlobalWeld.weldJ1.Eta, 3)
-            Assert.Equal(50000 / 1464, GlobalWeld.weldJ2.TauPar, 2)
-        End Using
+        Dim sections = GlobalProfile.ProfListSteel.ToList(), plate = sections(0)
+        plate.Id = 220
+        plate.NameMat = "Plate - S355"
+        GlobalProfile.ProfListSteel.Add(plate)
+        Try
+            Using frm As New aWeld.frmWeldJoint
+                frm.Show()
+                Type(frm, "txt1", "200")
+                Assert.Equal(200.0F, GlobalWeld.weldJoint.N)
+                Assert.Equal(510.0F, GlobalProfile.ProfWeld.fuk)
+                Assert.Equal(106.05, GlobalWeld.weldJ1.SigPerp, 2)
+                Assert.Equal(0.468, GlobalWeld.weldJ1.Eta, 3)
+                Assert.Equal(50000 / 1464, GlobalWeld.weldJ2.TauPar, 2)
+                Dim section = Find(Of ComboBox)(frm, "cboProfile")
+                section.SelectedIndex = 4
+                Raise(section, "OnSelectionChangeCommitted")
+                Assert.True(Find(Of CheckBox)(frm, "chkEndWeld").Visible)
+            End Using
+        Finally
+            GlobalProfile.ProfListSteel.Clear()
+            GlobalProfile.ProfListSteel.AddRange(sections)
+        End Try
     End Sub
 
     ''' <summary>

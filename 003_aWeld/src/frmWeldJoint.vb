@@ -316,7 +316,7 @@ Public Class frmWeldJoint
             grbCopehole.Visible = False
         End If
         Select Case GlobalProfile.ProfWeld.Id
-            Case 101 To 105, 131, 132, 161, 162, 201, 202, 210, 221
+            Case 101 To 105, 131, 132, 161, 162, 201, 202, 210, 220, 221, 301
                 chkEndWeld.Visible = True
             Case 100 To 320
                 chkEndWeld.Visible = False
