@@ -375,7 +375,7 @@ Public Class frmWeldFatigue
 
     ''' <summary>
     ''' Stores the whole-number thickness. When s is no longer below t/2, s is pulled down to half a
-    ''' millimetre under it, so lowering t to 10 with s = 5 gives s = 4.5.
+    ''' millimetre under it, so lowering t to 10 with s = 5 gives s = 4.5, and z is held to 2·s.
     ''' </summary>
     Private Sub nudT_ValueChanged(sender As Object, e As EventArgs) Handles nudT.ValueChanged
 
@@ -387,13 +387,17 @@ Public Class frmWeldFatigue
         If GlobalWeld.weldDF.t <= 2 * GlobalWeld.weldDF.s Then
             GlobalWeld.weldDF.s = 0.5 * GlobalWeld.weldDF.t - 0.5
             txt13.Text = Format(GlobalWeld.weldDF.s, "#0.0")
+            If GlobalWeld.weldDF.z > 2 * GlobalWeld.weldDF.s Then
+                GlobalWeld.weldDF.z = 2 * GlobalWeld.weldDF.s
+                txt14.Text = Format(GlobalWeld.weldDF.z, "#0.0")
+            End If
         End If
         UpdateCalcWeld()
     End Sub
 
 
     ''' <summary>
-    ''' Enter and Down go on to txt13, and Up goes back to txt12.
+    ''' Enter and Down go on to txt12, and Up goes back to cboMatA.
     ''' </summary>
     Private Sub nudT_KeyDown(sender As Object, e As KeyEventArgs) Handles nudT.KeyDown
 
@@ -403,10 +407,10 @@ Public Class frmWeldFatigue
             Case Keys.Enter, Keys.Down
                 e.SuppressKeyPress = True
 
-                txt13.Focus()
+                txt12.Focus()
             Case Keys.Up
 
-                txt12.Focus()
+                cboMatA.Focus()
         End Select
 
     End Sub
