@@ -174,8 +174,9 @@ Public Class frmSetupWeld
         ' The Graphics is disposed once drawing is done. The bitmap itself stays alive as the
         ' picture box image.
         gr.Dispose()
-        ' The image is cleared first and then set to the new bitmap, so the control repaints with
-        ' it.
+        ' The old bitmap is disposed and the image cleared first, and then set to the new bitmap, so
+        ' the control repaints with it.
+        picGroove.Image?.Dispose()
         picGroove.Image = Nothing
         picGroove.Image = pic
 
@@ -186,6 +187,7 @@ Public Class frmSetupWeld
         Dim oOBJDrawCon2 As New cDrawWeld(pic2, GlobalWritePrint.FontSize, gr2)
         oOBJDrawCon2.DrawWeldGap()
         gr2.Dispose()
+        picGap.Image?.Dispose()
         picGap.Image = Nothing
         picGap.Image = pic2
     End Sub
