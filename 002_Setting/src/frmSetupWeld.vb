@@ -42,7 +42,7 @@ Public Class frmSetupWeld
 
     End Sub
 
-    Private Sub frmSetup_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSetupWeld_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
       
 
@@ -244,7 +244,7 @@ Public Class frmSetupWeld
 
     End Sub
 
-    Private Sub txtweldA_FW_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldA_Gap.TextChanged
+    Private Sub txtweldA_Gap_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldA_Gap.TextChanged
 
     End Sub
 
@@ -288,7 +288,7 @@ Public Class frmSetupWeld
         DrawWeld()
     End Sub
 
-    Private Sub txtweldB_PP_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldB_Groove.TextChanged
+    Private Sub txtweldB_Groove_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldB_Groove.TextChanged
 
     End Sub
 
@@ -361,7 +361,7 @@ Public Class frmSetupWeld
 
     End Sub
 
-    Private Sub txtweldA_PP_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldA_Groove.TextChanged
+    Private Sub txtweldA_Groove_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldA_Groove.TextChanged
 
     End Sub
 
@@ -484,7 +484,7 @@ Public Class frmSetupWeld
 
     End Sub
 
-    Private Sub txtweldB_FW_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldB_Gap.TextChanged
+    Private Sub txtweldB_Gap_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtweldB_Gap.TextChanged
 
     End Sub
 
@@ -492,7 +492,7 @@ Public Class frmSetupWeld
     ''' Same rules as the Weld A gap handler, 0 to 5 with one decimal, applied to Weld B's gap,
     ''' followed by a redraw.
     ''' </summary>
-    Private Sub txtweldB_FW_Validated(sender As Object, e As EventArgs) Handles txtweldB_Gap.Validated
+    Private Sub txtweldB_Gap_Validated(sender As Object, e As EventArgs) Handles txtweldB_Gap.Validated
         Dim Text As TextBox = CType(sender, TextBox)
         Try
             Dim wert As Single

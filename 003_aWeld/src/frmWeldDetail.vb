@@ -406,7 +406,7 @@ Public Class frmWeldDetail
 
     End Sub
 
-    Private Sub grb1_Enter(sender As Object, e As EventArgs) Handles grb11.Enter
+    Private Sub grb11_Enter(sender As Object, e As EventArgs) Handles grb11.Enter
 
     End Sub
 
@@ -453,19 +453,19 @@ Public Class frmWeldDetail
     End Sub
 
 
-    Private Sub txt102_TabStopChanged(sender As Object, e As EventArgs) Handles txt15.TabStopChanged
+    Private Sub txt15_TabStopChanged(sender As Object, e As EventArgs) Handles txt15.TabStopChanged
 
     End Sub
 
-    Private Sub txt32_TextChanged(sender As Object, e As EventArgs) Handles txt13.TextChanged
+    Private Sub txt13_TextChanged(sender As Object, e As EventArgs) Handles txt13.TextChanged
 
     End Sub
 
-    Private Sub GroupBox1_Enter(sender As Object, e As EventArgs) Handles grb1.Enter
+    Private Sub grb1_Enter(sender As Object, e As EventArgs) Handles grb1.Enter
 
     End Sub
 
-    Private Sub frmWeld_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmWeldDetail_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 
@@ -496,7 +496,7 @@ Public Class frmWeldDetail
         UpdateCalcWeld()
     End Sub
 
-    Private Sub txt31_TextChanged(sender As Object, e As EventArgs) Handles txt12.TextChanged
+    Private Sub txt12_TextChanged(sender As Object, e As EventArgs) Handles txt12.TextChanged
 
     End Sub
 
@@ -526,7 +526,7 @@ Public Class frmWeldDetail
         UpdateCalcWeld()
     End Sub
 
-    Private Sub txt02_TextChanged(sender As Object, e As EventArgs) Handles txt20.TextChanged
+    Private Sub txt20_TextChanged(sender As Object, e As EventArgs) Handles txt20.TextChanged
 
     End Sub
 
@@ -673,7 +673,7 @@ Public Class frmWeldDetail
 
     End Sub
 
-    Private Sub cboMat1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboMatA.SelectedIndexChanged
+    Private Sub cboMatA_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboMatA.SelectedIndexChanged
 
     End Sub
 
@@ -681,7 +681,7 @@ Public Class frmWeldDetail
     ''' In the material list, Down would step to the next material; suppressing the key makes Down
     ''' move focus to t instead.
     ''' </summary>
-    Private Sub cboMat1_KeyDown(sender As Object, e As KeyEventArgs) Handles cboMatA.KeyDown
+    Private Sub cboMatA_KeyDown(sender As Object, e As KeyEventArgs) Handles cboMatA.KeyDown
         Select Case e.KeyCode
             Case Keys.Down, Keys.Enter, Keys.Return
                 e.SuppressKeyPress = True
@@ -697,7 +697,7 @@ Public Class frmWeldDetail
     ''' Down or Enter goes to a for types 0, 1 and 4 and to s for types 2 and 3, the first visible
     ''' size field. The key is suppressed so the selected type does not also change.
     ''' </summary>
-    Private Sub cboFillet1_KeyDown(sender As Object, e As KeyEventArgs) Handles cboWeldA.KeyDown
+    Private Sub cboWeldA_KeyDown(sender As Object, e As KeyEventArgs) Handles cboWeldA.KeyDown
         Select Case e.KeyCode
             Case Keys.Down, Keys.Enter, Keys.Return
                 Select Case GlobalWeld.weldD1.type
@@ -1148,7 +1148,7 @@ Public Class frmWeldDetail
     Private Sub grb2_Enter(sender As Object, e As EventArgs) Handles grb2.Enter
     End Sub
 
-    Private Sub GroupBox5_Enter(sender As Object, e As EventArgs) Handles grp21.Enter
+    Private Sub grp21_Enter(sender As Object, e As EventArgs) Handles grp21.Enter
 
     End Sub
 
@@ -1156,7 +1156,7 @@ Public Class frmWeldDetail
 
     End Sub
 
-    Private Sub GroupBox3_Enter(sender As Object, e As EventArgs) Handles grb30.Enter
+    Private Sub grb30_Enter(sender As Object, e As EventArgs) Handles grb30.Enter
 
     End Sub
 
@@ -1255,7 +1255,7 @@ Public Class frmWeldDetail
 
     End Sub
 
-    Private Sub GroupBox1_Enter_1(sender As Object, e As EventArgs) Handles GroupBox1.Enter
+    Private Sub GroupBox1_Enter(sender As Object, e As EventArgs) Handles GroupBox1.Enter
 
     End Sub
 End Class

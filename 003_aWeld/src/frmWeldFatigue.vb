@@ -40,7 +40,7 @@ Public Class frmWeldFatigue
 
     End Sub
 
-    Private Sub frmWeldDetailFatigue_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmWeldFatigue_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

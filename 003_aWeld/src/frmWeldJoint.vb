@@ -89,7 +89,7 @@ Public Class frmWeldJoint
 
     End Sub
 
-    Private Sub frmJoint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmWeldJoint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 
@@ -283,7 +283,7 @@ Public Class frmWeldJoint
 
     End Sub
 
-    Private Sub txt15_TextChanged(sender As Object, e As EventArgs) Handles txt21.TextChanged
+    Private Sub txt21_TextChanged(sender As Object, e As EventArgs) Handles txt21.TextChanged
 
     End Sub
 
@@ -830,7 +830,7 @@ Public Class frmWeldJoint
         End Select
     End Sub
 
-    Private Sub TextBox11_TextChanged(sender As Object, e As EventArgs) Handles txt4.TextChanged
+    Private Sub txt4_TextChanged(sender As Object, e As EventArgs) Handles txt4.TextChanged
 
     End Sub
 
@@ -920,7 +920,7 @@ Public Class frmWeldJoint
     ''' which may change both. OK leaves the changes and clears the global ResultsOK flag. Cancel
     ''' puts the saved profile and list contents back. Any other result leaves things as they are.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSection.Click
+    Private Sub btnSection_Click(sender As Object, e As EventArgs) Handles btnSection.Click
 
         GlobalProfile.ProfBu = GlobalProfile.Prof
         ' The backup list is cleared before filling, so it holds exactly the current entries and
@@ -953,7 +953,7 @@ Public Class frmWeldJoint
     End Sub
 
 
-    Private Sub txtRat_TextChanged(sender As Object, e As EventArgs) Handles txtCope.TextChanged
+    Private Sub txtCope_TextChanged(sender As Object, e As EventArgs) Handles txtCope.TextChanged
 
     End Sub
 
@@ -1019,7 +1019,7 @@ Public Class frmWeldJoint
     ''' <summary>
     ''' Enter or Down from the radius moves to weld 1's type combo, which starts the weld inputs.
     ''' </summary>
-    Private Sub txtRat_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCope.KeyDown
+    Private Sub txtCope_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCope.KeyDown
         Select Case e.KeyCode
             Case Keys.Return, Keys.Down
                 cboWeld1.Focus()
