@@ -679,13 +679,13 @@ Public Class frmSetupWeld
     ''' </summary>
     Private Sub cboWeld_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboWeld.SelectionChangeCommitted
         If Initializing Then Exit Sub
-        Dim acZ As GlobalSetupSteelWeld.sSetupSteelData                 ' Contains information relating to the chosen weld country
-        acZ = GlobalSetupSteelWeld.SetupSteelData.Item(CStr(cboWeld.SelectedValue))
-        GlobalSetupSteelWeld.SetupWeld.CountryName = acZ.CountryName
+        Dim country As GlobalSetupSteelWeld.sSetupSteelData                 ' Contains information relating to the chosen weld country
+        country = GlobalSetupSteelWeld.SetupSteelData.Item(CStr(cboWeld.SelectedValue))
+        GlobalSetupSteelWeld.SetupWeld.CountryName = country.CountryName
         If GlobalSetupSteelWeld.SetupWeld.CountryName.Contains("User") Then
         Else
-            GlobalSetupSteelWeld.SetupWeld.gm0 = acZ.gm0
-            GlobalSetupSteelWeld.SetupWeld.gm2 = acZ.gm2
+            GlobalSetupSteelWeld.SetupWeld.gm0 = country.gm0
+            GlobalSetupSteelWeld.SetupWeld.gm2 = country.gm2
         End If
         WriteInput()
     End Sub

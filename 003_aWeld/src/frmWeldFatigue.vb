@@ -123,14 +123,14 @@ Public Class frmWeldFatigue
     ''' </summary>
     Private Sub txt12_Validated(sender As Object, e As EventArgs) Handles txt12.Validated
         Dim box As TextBox
-        Dim lenx As Single
+        Dim value As Single
 
         box = txt12
 
         Try
-            lenx = CSng(convertDecimal(box.Text))
+            value = CSng(convertDecimal(box.Text))
 
-            If lenx < 0 Then
+            If value < 0 Then
                 MsgBox(" Sig >= 0 ")
                 box.Focus()
                 Exit Sub
@@ -138,15 +138,15 @@ Public Class frmWeldFatigue
 
             ' Rounding to one decimal and reading the text back makes the stored value equal the
             ' shown one, so 12.34 becomes 12.3.
-            box.Text = Format(lenx, "#0.0")
-            lenx = CSng(box.Text)
+            box.Text = Format(value, "#0.0")
+            value = CSng(box.Text)
         Catch ex As Exception
             MsgBox(" You Must Enter a numeric number ")
             box.Focus()
             Exit Sub
         End Try
 
-        GlobalWeld.weldDF.Sig = lenx
+        GlobalWeld.weldDF.Sig = value
         UpdateCalcWeld()
     End Sub
 
@@ -176,20 +176,20 @@ Public Class frmWeldFatigue
     ''' </summary>
     Private Sub txt13_Validated(sender As Object, e As EventArgs) Handles txt13.Validated
         Dim box As TextBox
-        Dim lenx As Single
+        Dim value As Single
 
         box = txt13
 
         Try
-            lenx = CSng(convertDecimal(box.Text))
+            value = CSng(convertDecimal(box.Text))
 
-            If lenx < 1 Then
+            If value < 1 Then
                 MessageBox.Show(" s >= 1mm", "Weld", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 Me.txt13.Text = CStr(1)
                 box.Focus()
                 Exit Sub
             End If
-            If lenx > (GlobalWeld.weldDF.t / 2) Then
+            If value > (GlobalWeld.weldDF.t / 2) Then
 
                 MessageBox.Show(" s <= t/2 ", "Weld", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
 
@@ -198,15 +198,15 @@ Public Class frmWeldFatigue
                 Exit Sub
             End If
 
-            box.Text = Format(lenx, "#0.0")
-            lenx = CSng(box.Text)
+            box.Text = Format(value, "#0.0")
+            value = CSng(box.Text)
         Catch ex As Exception
             MessageBox.Show(" You Must Enter a numeric number ", "Weld", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
             box.Focus()
             Exit Sub
         End Try
 
-        GlobalWeld.weldDF.s = lenx
+        GlobalWeld.weldDF.s = value
         UpdateCalcWeld()
     End Sub
 
@@ -219,20 +219,20 @@ Public Class frmWeldFatigue
     ''' </summary>
     Private Sub txt14_Validated(sender As Object, e As EventArgs) Handles txt14.Validated
         Dim box As TextBox
-        Dim lenx As Single
+        Dim value As Single
 
         box = txt14
 
         Try
-            lenx = CSng(convertDecimal(box.Text))
+            value = CSng(convertDecimal(box.Text))
 
-            If lenx < 0 Then
+            If value < 0 Then
                 MessageBox.Show(" z >= 0 ", "Weld", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 Me.txt14.Text = CStr(0)
                 box.Focus()
                 Exit Sub
             End If
-            If lenx > (2 * GlobalWeld.weldDF.s) Then
+            If value > (2 * GlobalWeld.weldDF.s) Then
 
                 MessageBox.Show(" z <= 2*s ", "Weld", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
 
@@ -240,15 +240,15 @@ Public Class frmWeldFatigue
                 box.Focus()
                 Exit Sub
             End If
-            box.Text = Format(lenx, "#0.0")
-            lenx = CSng(box.Text)
+            box.Text = Format(value, "#0.0")
+            value = CSng(box.Text)
         Catch ex As Exception
             MessageBox.Show(" You Must Enter a numeric number ", "Weld", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
             box.Focus()
             Exit Sub
         End Try
 
-        GlobalWeld.weldDF.z = lenx
+        GlobalWeld.weldDF.z = value
         UpdateCalcWeld()
 
     End Sub
@@ -381,9 +381,7 @@ Public Class frmWeldFatigue
 
         If Initializing = True Then Exit Sub
 
-        Dim a As Integer
-        a = Convert.ToInt32(nudT.Value)
-        GlobalWeld.weldDF.t = a
+        GlobalWeld.weldDF.t = Convert.ToInt32(nudT.Value)
         If GlobalWeld.weldDF.t <= 2 * GlobalWeld.weldDF.s Then
             GlobalWeld.weldDF.s = 0.5 * GlobalWeld.weldDF.t - 0.5
             txt13.Text = Format(GlobalWeld.weldDF.s, "#0.0")

@@ -122,7 +122,6 @@ Public Class frmWeldJoint
     Public Sub writeInput()
 
         'update combobox material
-        Dim lname As String
         Dim inam As Integer
 
         ' Each item is the NameMat of the profile at the same index in ProfListSteel.
@@ -130,7 +129,6 @@ Public Class frmWeldJoint
         ' into a list index. Clearing first keeps repeated calls from adding duplicates.
         With Me.cboProfile
             .Items.Clear()
-            lname = GlobalProfile.ProfListSteel(0).Name
             For inam = 0 To GlobalProfile.ProfListSteel.Count - 1
                 .Items.Add(GlobalProfile.ProfListSteel(inam).NameMat)
             Next
