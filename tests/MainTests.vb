@@ -2,7 +2,7 @@ Imports Globals
 Imports Xunit
 
 ''' <summary>
-''' The jobs of 001_aMain: the start, project information, licence and terrain information.
+''' The jobs of aMain: the start, project information, licence and terrain information.
 ''' </summary>
 Public Class MainTests
 

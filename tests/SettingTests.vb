@@ -2,7 +2,7 @@ Imports Globals
 Imports Xunit
 
 ''' <summary>
-''' The weld setting dialog (002_Setting) and the rules its entries rest on.
+''' The weld setting dialog (Setting) and the rules its entries rest on.
 ''' </summary>
 Public Class SettingTests
 

@@ -2,7 +2,7 @@ Imports Globals
 Imports Xunit
 
 ''' <summary>
-''' The weld panels of 003_aWeld, the checks behind them (mCalcWeld) and the section dialog.
+''' The weld panels of aWeld, the checks behind them (mCalcWeld) and the section dialog.
 ''' </summary>
 Public Class WeldTests
 
